@@ -23,6 +23,11 @@ Partial Public Class player
         InitializeComponent()
     End Sub
 
+    Private Sub player_Load(sender As Object, e As EventArgs) Handles Me.Load
+        web.Navigate(starturl)
+        address.Text = starturl
+    End Sub
+
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
