@@ -4,6 +4,20 @@ Public Class SettingsTests
         Drive(Sub() My.Forms.Main.opensettings.PerformClick(), act)
     End Sub
 
+    ''' <summary>
+    ''' Clicks a button of the "Update and Files" tab (a button on a hidden tab takes no click),
+    ''' then closes the dialog. Returns the texts of the message boxes that the click showed.
+    ''' </summary>
+    Private Shared Function ClickOnTheSecondTab(button As Func(Of settings, Button)) As List(Of String)
+        Dim texts As List(Of String) = Nothing
+        WithTheDialog(Sub(dialog)
+                          dialog.TabControl1.SelectedTab = dialog.TabPage2
+                          texts = Drive(Of Form)(Sub() button(dialog).PerformClick())
+                          dialog.Close()
+                      End Sub)
+        Return texts
+    End Function
+
     <Fact>
     Public Sub SwitchingTheTypeListsItsFormatsAndChoosesItsDefault()
         OnUiThread(Sub()
@@ -44,13 +58,7 @@ Public Class SettingsTests
     Public Sub OpenTheCacheFolderShowsItsNoticeThenRunsExplorerOnTheProgramsFolder()
         OnUiThread(Sub()
                        Dim record = Path.Combine(FakeBin, "explorer.folder")
-                       Dim notices As List(Of String) = Nothing
-                       WithTheDialog(Sub(dialog)
-                                         dialog.TabControl1.SelectedTab = dialog.TabPage2
-                                         notices = Drive(Of Form)(Sub() dialog.cachefolder.PerformClick())
-                                         dialog.Close()
-                                     End Sub)
-                       Assert.Single(notices)
+                       Assert.Single(ClickOnTheSecondTab(Function(dialog) dialog.cachefolder))
                        Dim deadline = Date.Now.AddSeconds(10)
                        Do Until File.Exists(record) OrElse Date.Now > deadline
                            Threading.Thread.Sleep(50)
@@ -62,13 +70,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub UpdateTheDownloadEngineGoesThroughTheMainWindow()
         OnUiThread(Sub()
-                       Dim texts As List(Of String) = Nothing
-                       WithTheDialog(Sub(dialog)
-                                         dialog.TabControl1.SelectedTab = dialog.TabPage2
-                                         texts = Drive(Of Form)(Sub() dialog.updateytdl.PerformClick())
-                                         dialog.Close()
-                                     End Sub)
-                       Assert.Equal({"engine says -U" & vbLf & "engine error" & vbLf}, texts)
+                       Assert.Equal({"engine says -U" & vbLf & "engine error" & vbLf}, ClickOnTheSecondTab(Function(dialog) dialog.updateytdl))
                    End Sub)
     End Sub
 End Class
