@@ -929,9 +929,9 @@ Partial Class player
         '
         'UseTheIntegratedAdblockexperimentalToolStripMenuItem
         '
-        Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.Checked = My.MySettings.Default.useadblock
         Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.CheckOnClick = true
         Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.Checked = My.MySettings.Default.useadblock
         Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.Name = "UseTheIntegratedAdblockexperimentalToolStripMenuItem"
         Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.Size = New System.Drawing.Size(373, 22)
         Me.UseTheIntegratedAdblockexperimentalToolStripMenuItem.Text = "Use the Integrated Adblock (experimental)"

@@ -11,4 +11,18 @@ Public Class PlayerTests
                        player.Close()
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ThePlayerMenuShowsTheSavedAdblockChoice()
+        OnUiThread(Sub()
+                       My.Settings.useadblock = False
+                       Try
+                           My.Forms.Main.openplayer.PerformClick()
+                           Assert.False(My.Forms.player.UseTheIntegratedAdblockexperimentalToolStripMenuItem.Checked)
+                           My.Forms.player.Close()
+                       Finally
+                           My.Settings.useadblock = True
+                       End Try
+                   End Sub)
+    End Sub
 End Class
