@@ -6,7 +6,7 @@ Partial Public Class player
     ''' <summary>
     ''' The text after about: is the page content itself, not an address to load.
     ''' </summary>
-    Public homepage As String = "about:<p align=center><br><br><br><br><br><br><br><br><FONT FACE=" + Chr(&HD) + "sans-serif" + Chr(&HD) + "><a href=" + Chr(&HD) + "http://www.youtube.com/" + Chr(&HD) + ">Click here</a> to start the YouTube Website Browser.</p>"
+    Public homepage As String = "about:<p align=center><br><br><br><br><br><br><br><br><FONT FACE=" + vbCr + "sans-serif" + vbCr + "><a href=" + vbCr + "http://www.youtube.com/" + vbCr + ">Click here</a> to start the YouTube Website Browser.</p>"
     ''' <summary>
     ''' These copy homepage, so they must stay declared after it because field initializers run in
     ''' declaration order.
