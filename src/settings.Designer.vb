@@ -36,7 +36,7 @@ Partial Class settings
         Me.outputtypedefaut = New System.Windows.Forms.ComboBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.dllistgridlines = New System.Windows.Forms.CheckBox()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TableLayoutPanel6 = New System.Windows.Forms.TableLayoutPanel()
         Me.autoupdate = New System.Windows.Forms.CheckBox()
@@ -45,7 +45,7 @@ Partial Class settings
         Me.cachefolder = New System.Windows.Forms.Button()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.okbutton = New System.Windows.Forms.Button()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
@@ -242,7 +242,7 @@ Partial Class settings
         Me.TableLayoutPanel3.ColumnCount = 1
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel3.Controls.Add(Me.CheckBox1, 0, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.dllistgridlines, 0, 0)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel3.Location = New System.Drawing.Point(3, 16)
         Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
@@ -252,18 +252,18 @@ Partial Class settings
         Me.TableLayoutPanel3.Size = New System.Drawing.Size(218, 145)
         Me.TableLayoutPanel3.TabIndex = 0
         '
-        'CheckBox1
+        'dllistgridlines
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Checked = Global.VideoDownloader.My.MySettings.Default.dllistgridlines
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.VideoDownloader.My.MySettings.Default, "dllistgridlines", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.CheckBox1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.CheckBox1.Location = New System.Drawing.Point(3, 3)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(212, 139)
-        Me.CheckBox1.TabIndex = 0
-        Me.CheckBox1.Text = "Show Grid Lines"
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.dllistgridlines.AutoSize = True
+        Me.dllistgridlines.Checked = Global.VideoDownloader.My.MySettings.Default.dllistgridlines
+        Me.dllistgridlines.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.VideoDownloader.My.MySettings.Default, "dllistgridlines", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.dllistgridlines.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dllistgridlines.Location = New System.Drawing.Point(3, 3)
+        Me.dllistgridlines.Name = "dllistgridlines"
+        Me.dllistgridlines.Size = New System.Drawing.Size(212, 139)
+        Me.dllistgridlines.TabIndex = 0
+        Me.dllistgridlines.Text = "Show Grid Lines"
+        Me.dllistgridlines.UseVisualStyleBackColor = True
         '
         'TabPage2
         '
@@ -364,7 +364,7 @@ Partial Class settings
         'FlowLayoutPanel1
         '
         Me.FlowLayoutPanel1.AutoSize = True
-        Me.FlowLayoutPanel1.Controls.Add(Me.Button1)
+        Me.FlowLayoutPanel1.Controls.Add(Me.okbutton)
         Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(3, 418)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
@@ -372,14 +372,14 @@ Partial Class settings
         Me.FlowLayoutPanel1.Size = New System.Drawing.Size(794, 29)
         Me.FlowLayoutPanel1.TabIndex = 1
         '
-        'Button1
+        'okbutton
         '
-        Me.Button1.Location = New System.Drawing.Point(716, 3)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "OK"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.okbutton.Location = New System.Drawing.Point(716, 3)
+        Me.okbutton.Name = "okbutton"
+        Me.okbutton.Size = New System.Drawing.Size(75, 23)
+        Me.okbutton.TabIndex = 0
+        Me.okbutton.Text = "OK"
+        Me.okbutton.UseVisualStyleBackColor = True
         '
         'settings
         '
@@ -436,8 +436,8 @@ Partial Class settings
     Friend WithEvents autoupdate As CheckBox
     Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
     Friend WithEvents FlowLayoutPanel1 As FlowLayoutPanel
-    Friend WithEvents Button1 As Button
+    Friend WithEvents okbutton As Button
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
-    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents dllistgridlines As CheckBox
 End Class

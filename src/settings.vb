@@ -43,7 +43,7 @@ Public Class settings
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub okbutton_Click(sender As Object, e As EventArgs) Handles okbutton.Click
         ' The bound controls write to My.Settings as they change; this call persists them.
         My.Settings.Save()
         Me.Close()

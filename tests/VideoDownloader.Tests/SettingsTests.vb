@@ -46,7 +46,7 @@ Public Class SettingsTests
                        WithTheDialog(Sub(dialog)
                                          dialog.outputformatdefaut.Text = "FLAC"
                                          dialog.autoclose.Checked = True
-                                         dialog.Button1.PerformClick()
+                                         dialog.okbutton.PerformClick()
                                      End Sub)
                        Assert.False(My.Forms.settings.Visible)
                        Dim saved As New My.MySettings()
